@@ -1,0 +1,59 @@
+Imports System.IO
+Imports System.Windows.Resources
+Imports System.IO.IsolatedStorage
+Imports System.Xml
+Imports System.Xml.Serialization
+
+Module ModXML
+
+	Public Class UsuarioActual
+		Public CveUsuario As Integer
+		Public CveSucursal As Integer
+	End Class
+	Public Class EmpresaActual
+		Public CveEmpresa As Integer
+		Public Empresa As String
+		Public Direccion As String
+		Public NoExt As String
+		Public NoInt As String
+		Public Colonia As String
+		Public Ciudad As String
+		Public CP As Integer
+		Public Telefono As String
+		Public Estado As String
+		Public RFC As String
+	End Class
+	Public Class SucursalActual
+		Public CveSucursal As Integer = -1
+	End Class
+
+	Public Function ValorXML(ByVal n As String, ByVal Campo As String, Optional ByVal Retorno As String = "") As String
+		n = "<?xml version='1.0' encoding='utf-8' standalone='yes'?>" & n
+		Dim elems = XDocument.Parse(n)
+		Dim list = (From item In elems.Descendants(Campo) Select item.Value).FirstOrDefault
+		Return list
+	End Function
+
+	Public Function ObjetoToXml(ByVal obj As Object, ByVal tipo As System.Type) As String
+		Dim xml As String
+		Dim xmlSer As New XmlSerializer(tipo)
+		Dim textWriter As New StringWriter()
+		xmlSer.Serialize(textWriter, obj)
+		xml = textWriter.ToString()
+		Return xml
+	End Function
+	Public Function XmlToObjeto(ByVal obj As Object, ByVal tipo As System.Type) As String
+		Dim xml As String
+		Dim xmlSer As New XmlSerializer(tipo)
+		Dim textWriter As New StringWriter()
+		xmlSer.Serialize(textWriter, obj)
+		xml = textWriter.ToString()
+		Return xml
+	End Function
+
+	Public Corte As New CorteActual
+	Public Class CorteActual
+		Public CveCorte As Integer
+		Public Descripcion As String
+	End Class
+End Module
