@@ -412,6 +412,74 @@ Namespace WS_PuntoVenta
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+    Partial Public Class HelloWorldRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="HelloWorld", [Namespace]:="http://tempuri.org/", Order:=0)>  _
+        Public Body As HelloWorldRequestBody
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal Body As HelloWorldRequestBody)
+            MyBase.New
+            Me.Body = Body
+        End Sub
+    End Class
+    
+    <System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://tempuri.org/"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+    Partial Public Class HelloWorldRequestBody
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+    End Class
+    
+    <System.ServiceModel.MessageContractAttribute(IsWrapped:=false),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+    Partial Public Class HelloWorldResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="HelloWorldResponse", [Namespace]:="http://tempuri.org/", Order:=0)>  _
+        Public Body As HelloWorldResponseBody
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal Body As HelloWorldResponseBody)
+            MyBase.New
+            Me.Body = Body
+        End Sub
+    End Class
+    
+    <System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://tempuri.org/"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+    Partial Public Class HelloWorldResponseBody
+        
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+        Public HelloWorldResult As String
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal HelloWorldResult As String)
+            MyBase.New
+            Me.HelloWorldResult = HelloWorldResult
+        End Sub
+    End Class
+    
+    <System.ServiceModel.MessageContractAttribute(IsWrapped:=false),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
     Partial Public Class GetProductosServiciosRequest
         
         ''' <summary>
@@ -630,6 +698,33 @@ Namespace WS_PuntoVenta
         End Sub
     End Class
     
+    <System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://tempuri.org/"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+    Partial Public Class GetUsuariosRolesProcesosRequestBody
+        
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+        Public Usuario As String
+        
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=1)>  _
+        Public Contraseña As String
+        
+        <System.Runtime.Serialization.DataMemberAttribute(Order:=2)>  _
+        Public CveProceso As Integer
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal Usuario As String, ByVal Contraseña As String, ByVal CveProceso As Integer)
+            MyBase.New
+            Me.Usuario = Usuario
+            Me.Contraseña = Contraseña
+            Me.CveProceso = CveProceso
+        End Sub
+    End Class
+    
     <System.ServiceModel.MessageContractAttribute(IsWrapped:=false),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
@@ -692,6 +787,17 @@ Namespace WS_PuntoVenta
         Public Sub New(ByVal Body As GetMetodosPagosRequestBody)
             MyBase.New
             Me.Body = Body
+        End Sub
+    End Class
+    
+    <System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://tempuri.org/"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+    Partial Public Class GetMetodosPagosRequestBody
+        
+        Public Sub New()
+            MyBase.New
         End Sub
     End Class
     
