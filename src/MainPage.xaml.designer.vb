@@ -93,4 +93,28 @@ Partial Public Class MainPage
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
     Friend WithEvents frmInicioCorte As Global.System.Windows.Controls.Frame
+    
+    Private _contentLoaded As Boolean
+    
+    '''<summary>
+    '''InitializeComponent
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public Sub InitializeComponent()
+        If _contentLoaded Then
+            Return
+        End If
+        _contentLoaded = true
+        Global.System.Windows.Application.LoadComponent(Me, New Global.System.Uri("/PV6;component/MainPage.xaml", Global.System.UriKind.Relative))
+        Me.LayoutRoot = CType(Me.FindName("LayoutRoot"),Global.System.Windows.Controls.Grid)
+        Me.pnlNavegacion = CType(Me.FindName("pnlNavegacion"),Global.System.Windows.Controls.StackPanel)
+        Me.pnlLogin = CType(Me.FindName("pnlLogin"),Global.System.Windows.Controls.StackPanel)
+        Me.LoginBorder = CType(Me.FindName("LoginBorder"),Global.System.Windows.Controls.Border)
+        Me.txtUsuario = CType(Me.FindName("txtUsuario"),Global.System.Windows.Controls.TextBox)
+        Me.txtPassword = CType(Me.FindName("txtPassword"),Global.System.Windows.Controls.PasswordBox)
+        Me.txtResultados = CType(Me.FindName("txtResultados"),Global.System.Windows.Controls.TextBlock)
+        Me.btnIniciarSesion = CType(Me.FindName("btnIniciarSesion"),Global.System.Windows.Controls.Button)
+        Me.frmPrincipal = CType(Me.FindName("frmPrincipal"),Global.System.Windows.Controls.Frame)
+        Me.frmInicioCorte = CType(Me.FindName("frmInicioCorte"),Global.System.Windows.Controls.Frame)
+    End Sub
 End Class

@@ -454,12 +454,14 @@ Partial Public Class Principal : Inherits UserControl
     Public Sub AddVentaCompletado(ByVal sender As Object, result As AddVentaCompletedEventArgs)
         If result.Result Then
 
-            ' The print fields are captured before the boxes are reset below.
-            items = Articulos
+            ' The print fields are captured before the boxes are reset below; the lines are copied,
+            ' since Articulos is cleared before the ticket prints.
+            items = New ObservableCollection(Of ClsVentaDetalleWS)(Articulos)
             SubTotalTicket = txtSubTotal.Text
             IVATicket = txtIVA.Text
             TotalTicket = txtTotal.Text
-
+            itemIndex = 0
+            printDoc.Print("Ticket")
 
         End If
         ' The ticket resets whether or not the sale was saved, so a failed save also empties the
