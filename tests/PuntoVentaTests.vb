@@ -10,7 +10,7 @@ Public Class PuntoVentaTests
     Private Shared Function Productos(ByVal Codigo As String, ByVal PS As String) As Task(Of GetProductosServiciosCompletedEventArgs)
         Dim proxy As New WS_PuntoVentaSoapClient
         Return Llamar(Of GetProductosServiciosCompletedEventArgs)(Sub(h) AddHandler proxy.GetProductosServiciosCompleted, h,
-                                                                Sub() proxy.GetProductosServiciosAsync(-1, -1, Codigo, PS, 1, 1))
+                                                                Sub() proxy.GetProductosServiciosAsync(-1, -1, Codigo, PS, 7, 3))
     End Function
 
     <Fact>
@@ -34,7 +34,7 @@ Public Class PuntoVentaTests
         Dim conocido = (Await Llamar(Of GetUsuariosDetalleCompletedEventArgs)(Sub(h) AddHandler proxy.GetUsuariosDetalleCompleted, h,
                                                                              Sub() proxy.GetUsuariosDetalleAsync(1))).Result
         Assert.Equal(1, conocido.CveUsuario)
-        Assert.Equal(1, conocido.CveSucursal)
+        Assert.Equal(3, conocido.CveSucursal)
         Assert.Equal("Abarrotes La Esquina", conocido.Empresa.EmpresaMember)
         Assert.Equal("Av. Juarez 120", conocido.Empresa.Direccion)
         Assert.Equal("Morelia", conocido.Empresa.Ciudad)
@@ -74,7 +74,7 @@ Public Class PuntoVentaTests
     Private Shared Async Function CortesAbiertos(ByVal Finalizado As Integer) As Task(Of ObjectModel.ObservableCollection(Of ClsVtaCortesWS))
         Dim proxy As New WS_PuntoVentaSoapClient
         Return (Await Llamar(Of GetVtaCortesCompletedEventArgs)(Sub(h) AddHandler proxy.GetVtaCortesCompleted, h,
-                                                               Sub() proxy.GetVtaCortesAsync("-1", "-1", 1, 1, Finalizado))).Result
+                                                               Sub() proxy.GetVtaCortesAsync("-1", "-1", 2, 7, Finalizado))).Result
     End Function
 
     Private Shared Async Function Movimiento(ByVal CveCorte As Integer, ByVal Importe As Double, ByVal TipoMovimiento As Integer) As Task(Of Integer)
@@ -92,19 +92,19 @@ Public Class PuntoVentaTests
     Private Shared Async Function Cerrar(ByVal CveCorte As Integer) As Task(Of Boolean)
         Dim proxy As New WS_PuntoVentaSoapClient
         Return (Await Llamar(Of UpdateFinalizadoVtaCortesCompletedEventArgs)(Sub(h) AddHandler proxy.UpdateFinalizadoVtaCortesCompleted, h,
-                                                                            Sub() proxy.UpdateFinalizadoVtaCortesAsync(CveCorte, 1))).Result
+                                                                            Sub() proxy.UpdateFinalizadoVtaCortesAsync(CveCorte, 7))).Result
     End Function
 
     <Fact>
     Public Async Function Turno_AbrirVenderMoverCajaYCerrar() As Task
         Dim proxy As New WS_PuntoVentaSoapClient
         Dim corte = (Await Llamar(Of AddVtaCortesCompletedEventArgs)(Sub(h) AddHandler proxy.AddVtaCortesCompleted, h,
-                                                                    Sub() proxy.AddVtaCortesAsync(Now, 500D, 1, "Turno de la mañana", 1))).Result
+                                                                    Sub() proxy.AddVtaCortesAsync(Now, 500D, 2, "Turno de la mañana", 7))).Result
         Assert.True(corte > 0)
 
         ' Two lines of 68.50 in all, paid 30 by card and 50 in cash: 11.50 of change.
         Dim venta As New ClsVentaWS With {.TipoDocto = "Rem", .SubTotal = 63.53, .IVA = 4.97, .Total = 68.5, .Fecha = Now,
-                                         .CveUsuario = 1, .CveCorte = corte, .CveEmpresa = 1}
+                                         .CveUsuario = 2, .CveCorte = corte, .CveEmpresa = 7}
         venta.Detalle = New ObjectModel.ObservableCollection(Of ClsVentaDetalleWS) From {
             New ClsVentaDetalleWS With {.CvePS = 1, .Codigo = "7501000111", .Cantidad = 2, .PU = 18, .PrecioFinal = 18, .Total = 36, .IVA = 0.16},
             New ClsVentaDetalleWS With {.CvePS = 3, .Codigo = "7501000333", .Cantidad = 1, .PU = 32.5, .PrecioFinal = 32.5, .Total = 32.5}}
@@ -121,11 +121,11 @@ Public Class PuntoVentaTests
         Assert.Equal(500.0, abierto.ImporteInicial)
         Assert.Equal(68.5, abierto.Vendido)
         Assert.Equal(38.5, abierto.VendidoEfectivo)
-        Assert.Equal("Ana Lopez", abierto.UsuarioNombre)
+        Assert.Equal("Luis Garcia", abierto.UsuarioNombre)
 
         proxy = New WS_PuntoVentaSoapClient
         Dim pagos = (Await Llamar(Of GetVentasPagoGetCompletedEventArgs)(Sub(h) AddHandler proxy.GetVentasPagoGetCompleted, h,
-                                                                        Sub() proxy.GetVentasPagoGetAsync(corte, 1))).Result
+                                                                        Sub() proxy.GetVentasPagoGetAsync(corte, 7))).Result
         Assert.Equal({"Efectivo 38.5", "Tarjeta 30"}, pagos.Select(Function(p) p.MetodoPago & " " & p.Importe.ToString(Globalization.CultureInfo.InvariantCulture)))
 
         Assert.True(Await Movimiento(corte, 100, 1) > 0)

@@ -33,7 +33,7 @@ Public Class SIGTests
         Assert.Equal("Luis Garcia", usuario.Nombre)
         Assert.Equal(1, usuario.CveRol)
         Assert.Equal("Supervisor", usuario.Rol)
-        Assert.Equal(1, usuario.CveEmpresa)
+        Assert.Equal(7, usuario.CveEmpresa)
         Assert.Equal("Abarrotes La Esquina", usuario.Empresa)
 
         Assert.Null((Await Login2("supervisor", "cajero123")).Result)
