@@ -52,7 +52,6 @@ Public Class ServicioPuntoVenta
     Private Class Corte
         Public CveCorte As Integer
         Public FechaInicial As Date
-        Public FechaFinal As Date
         Public ImporteInicial As Double
         Public Descripcion As String
         Public CveUsuario As Integer
@@ -63,7 +62,6 @@ Public Class ServicioPuntoVenta
     Private Class Movimiento
         Public CveMovimiento As Integer
         Public CveCorte As Integer
-        Public CveUsuario As Integer
         Public Importe As Double
         Public Descripcion As String
         Public TipoMovimiento As Integer
@@ -91,7 +89,7 @@ Public Class ServicioPuntoVenta
                 .CvePS = CInt(p.@CvePS), .CveClasificacion = CInt(p.@CveClasificacion),
                 .CveUnidadMedida = CInt(p.@CveUnidadMedida), .Codigo = p.@Codigo, .PS = p.@PS,
                 .Precio = CDbl(p.Attribute("Precio")), .Oferta = CDbl(p.Attribute("Oferta")),
-                .IVA = CDbl(p.Attribute("IVA")), .CveEmpresa = CInt(p.@CveEmpresa)})
+                .IVA = CDbl(p.Attribute("IVA"))})
         Next
         Return New GetProductosServiciosResponse(New GetProductosServiciosResponseBody(lista))
     End Function
@@ -104,7 +102,6 @@ Public Class ServicioPuntoVenta
             Dim e = datos.<Empresa>.First(Function(x) x.@CveEmpresa = u.@CveEmpresa)
             With usuario
                 .CveUsuario = CInt(u.@CveUsuario)
-                .Usuario = u.@Usuario
                 .Nombre = u.@Nombre
                 .CveRol = CInt(rol.@CveRol)
                 .Rol = rol.@Rol
@@ -159,9 +156,9 @@ Public Class ServicioPuntoVenta
             Dim suyas = ventas.Where(Function(v) v.CveCorte = c.CveCorte)
             Dim suyos = movimientos.Where(Function(m) m.CveCorte = c.CveCorte)
             lista.Add(New ClsVtaCortesWS With {
-                .CveCorte = c.CveCorte, .FechaInicial = c.FechaInicial, .FechaFinal = c.FechaFinal,
+                .CveCorte = c.CveCorte, .FechaInicial = c.FechaInicial,
                 .ImporteInicial = c.ImporteInicial, .Descripcion = c.Descripcion,
-                .Usuario = u.@Usuario, .UsuarioNombre = u.@Nombre,
+                .UsuarioNombre = u.@Nombre,
                 .Vendido = suyas.Sum(Function(v) v.Total),
                 .VendidoEfectivo = suyas.Sum(Function(v) Cobrado(v, Efectivo)),
                 .Ingresado = suyos.Where(Function(m) m.TipoMovimiento = 1).Sum(Function(m) m.Importe),
@@ -187,7 +184,7 @@ Public Class ServicioPuntoVenta
         If Abierto(b.CveCorte) IsNot Nothing Then
             clave = movimientos.Count + 1
             movimientos.Add(New Movimiento With {
-                .CveMovimiento = clave, .CveCorte = b.CveCorte, .CveUsuario = b.CveUsuario,
+                .CveMovimiento = clave, .CveCorte = b.CveCorte,
                 .Importe = b.Importe, .Descripcion = b.Descripcion, .TipoMovimiento = b.TipoMovimiento})
         End If
         Return New AddVta_MovimientosCajasResponse(New AddVta_MovimientosCajasResponseBody(clave))
@@ -206,7 +203,6 @@ Public Class ServicioPuntoVenta
         Dim c = Abierto(CveCorte)
         If c Is Nothing OrElse c.CveEmpresa <> CveEmpresa Then Return False
         c.Finalizado = True
-        c.FechaFinal = Now
         Return True
     End Function
 
