@@ -31,7 +31,7 @@ Module ModXML
 		n = "<?xml version='1.0' encoding='utf-8' standalone='yes'?>" & n
 		Dim elems = XDocument.Parse(n)
 		Dim list = (From item In elems.Descendants(Campo) Select item.Value).FirstOrDefault
-		Return list
+		Return If(list, Retorno)
 	End Function
 
 	Public Function ObjetoToXml(ByVal obj As Object, ByVal tipo As System.Type) As String
@@ -42,13 +42,10 @@ Module ModXML
 		xml = textWriter.ToString()
 		Return xml
 	End Function
-	Public Function XmlToObjeto(ByVal obj As Object, ByVal tipo As System.Type) As String
-		Dim xml As String
+	Public Function XmlToObjeto(ByVal obj As Object, ByVal tipo As System.Type) As Object
 		Dim xmlSer As New XmlSerializer(tipo)
-		Dim textWriter As New StringWriter()
-		xmlSer.Serialize(textWriter, obj)
-		xml = textWriter.ToString()
-		Return xml
+		Dim textReader As New StringReader(obj)
+		Return xmlSer.Deserialize(textReader)
 	End Function
 
 	Public Corte As New CorteActual
