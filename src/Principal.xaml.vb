@@ -56,7 +56,7 @@ Partial Public Class Principal : Inherits UserControl
             Dim itemElement = CType(ticket.ProductosServicios.ItemTemplate.LoadContent(), FrameworkElement)
             itemElement.DataContext = items(itemIndex)
 
-            CType(itemElement, UIElement).Measure(New Size(e.PrintableArea.Height, Double.PositiveInfinity))
+            CType(itemElement, UIElement).Measure(New Size(e.PrintableArea.Width, Double.PositiveInfinity))
 
             Dim futureHeight As Double = itemElement.DesiredSize.Height + ticket.DesiredSize.Height
 
@@ -68,7 +68,7 @@ Partial Public Class Principal : Inherits UserControl
             End If
 
             ticket.ProductosServicios.Items.Add(itemElement)
-            ticket.Measure(New Size(e.PrintableArea.Height, Double.PositiveInfinity))
+            ticket.Measure(New Size(e.PrintableArea.Width, Double.PositiveInfinity))
 
             itemIndex += 1
         End While
@@ -306,19 +306,23 @@ Partial Public Class Principal : Inherits UserControl
     End Sub
 
     Public Sub VtaCortesUpdateFinalizadoCompletado(ByVal sender As Object, result As UpdateFinalizadoVtaCortesCompletedEventArgs)
-        If result.Result Then
+        If result.Error IsNot Nothing Then
+            lblMensaje.Text = result.Error.Message
+        ElseIf result.Result Then
             lblMensaje.Text = "CORTE TURNO REALIZADO CORRECTAMENTE"
         Else
-            lblMensaje.Text = result.Error.Message
+            lblMensaje.Text = "CORTE TURNO NO REALIZADO"
         End If
     End Sub
 
     Public Sub Vta_MovimientosCajasCompletado(ByVal sender As Object, result As AddVta_MovimientosCajasCompletedEventArgs)
         ' The service returns a positive value only when the movement was recorded.
-        If result.Result > 0 Then
+        If result.Error IsNot Nothing Then
+            lblMensaje.Text = result.Error.Message
+        ElseIf result.Result > 0 Then
             lblMensaje.Text = "RETIRO DE DINERO INGRESADO CORRECTAMENTE"
         Else
-            lblMensaje.Text = result.Error.Message
+            lblMensaje.Text = "RETIRO DE DINERO NO INGRESADO"
         End If
     End Sub
 #End Region
@@ -369,10 +373,10 @@ Partial Public Class Principal : Inherits UserControl
 
     Public Sub ProductosServiciosCompletado(ByVal sender As Object, ByVal result As GetProductosServiciosCompletedEventArgs)
 
-        ' Exactly one match counts as found. Both zero matches and several matches fall through to
-        ' "not found".
+        ' Exactly one match counts as found. A failed call, zero matches and several matches fall
+        ' through to "not found".
         Dim Res As Integer =
-            If(Not result.Result Is Nothing AndAlso result.Result.Count = 1, 1, 0)
+            If(result.Error Is Nothing AndAlso Not result.Result Is Nothing AndAlso result.Result.Count = 1, 1, 0)
 
         If Res Then
             Dim Detalle As New ClsVentaDetalleWS()
@@ -452,7 +456,8 @@ Partial Public Class Principal : Inherits UserControl
 
 
     Public Sub AddVentaCompletado(ByVal sender As Object, result As AddVentaCompletedEventArgs)
-        If result.Result Then
+        ' A sale that was not saved keeps its lines, so it can be paid again.
+        If result.Error Is Nothing AndAlso result.Result Then
 
             ' The print fields are captured before the boxes are reset below; the lines are copied,
             ' since Articulos is cleared before the ticket prints.
@@ -463,19 +468,17 @@ Partial Public Class Principal : Inherits UserControl
             itemIndex = 0
             printDoc.Print("Ticket")
 
+            Articulos.Clear()
+
+            dgArticulos.ItemsSource = ""
+
+            lblProductoServicio.Text = ""
+            txtProductoServicio.Focus()
+            txtSubTotal.Text = "0"
+            txtIVA.Text = "0"
+            txtTotal.Text = "0"
+            txtDescuento.Text = "0"
         End If
-        ' The ticket resets whether or not the sale was saved, so a failed save also empties the
-        ' current ticket.
-        Articulos.Clear()
-
-        dgArticulos.ItemsSource = ""
-
-        lblProductoServicio.Text = ""
-        txtProductoServicio.Focus()
-        txtSubTotal.Text = "0"
-        txtIVA.Text = "0"
-        txtTotal.Text = "0"
-        txtDescuento.Text = "0"
     End Sub
 
     Protected Sub ActualizarDGArticulos()
