@@ -33,8 +33,9 @@ Partial Public Class windowCerrarTurno
         categories.GetVtaCortesAsync("-1", "-1", App.UsuarioActual.CveUsuario, App.UsuarioActual.CveEmpresa, 0)
     End Sub
     Public Sub GetVtaCortesCompleted(ByVal sender As Object, ByVal result As WS_PuntoVenta.GetVtaCortesCompletedEventArgs)
-        ' Only the first row returned is shown. On a null or empty result the labels stay blank.
-        If result.Result IsNot Nothing AndAlso result.Result.Count > 0 Then
+        ' Only the first row returned is shown. On a failed call or a null or empty result the
+        ' labels stay blank.
+        If result.Error Is Nothing AndAlso result.Result IsNot Nothing AndAlso result.Result.Count > 0 Then
             With result.Result.Item(0)
                 txtNombre.Text = String.Format("Corte de {0}, del {1}", .UsuarioNombre, .FechaInicial.ToShortDateString)
                 ' The end time is the local clock when the data arrives, not a server value.
@@ -59,8 +60,9 @@ Partial Public Class windowCerrarTurno
         categories.GetVentasPagoGetAsync(ModXML.Corte.CveCorte, App.UsuarioActual.CveEmpresa)
     End Sub
     Public Sub GetVentasPagoGetCompleted(ByVal sender As Object, ByVal result As WS_PuntoVenta.GetVentasPagoGetCompletedEventArgs)
-        ' On a null or empty result the grid and its total stay blank rather than showing zero.
-        If result.Result IsNot Nothing AndAlso result.Result.Count > 0 Then
+        ' On a failed call or a null or empty result the grid and its total stay blank rather than
+        ' showing zero.
+        If result.Error Is Nothing AndAlso result.Result IsNot Nothing AndAlso result.Result.Count > 0 Then
             Me.dgVentasPago.ItemsSource = result.Result
             Dim total As Double
             For i As Integer = 0 To result.Result.Count - 1
@@ -77,7 +79,7 @@ Partial Public Class windowCerrarTurno
         categories.GetVta_MovimientosCajasAsync(ModXML.Corte.CveCorte, 1)
     End Sub
     Public Sub GetVta_MovimientosCajasCompletedEntradas(ByVal sender As Object, ByVal result As WS_PuntoVenta.GetVta_MovimientosCajasCompletedEventArgs)
-        If result.Result IsNot Nothing AndAlso result.Result.Count > 0 Then
+        If result.Error Is Nothing AndAlso result.Result IsNot Nothing AndAlso result.Result.Count > 0 Then
             Me.dgEntradas.ItemsSource = result.Result
             Dim total As Double
             For i As Integer = 0 To result.Result.Count - 1
@@ -96,7 +98,7 @@ Partial Public Class windowCerrarTurno
         categories.GetVta_MovimientosCajasAsync(ModXML.Corte.CveCorte, 0)
     End Sub
     Public Sub GetVta_MovimientosCajasCompletedSalidas(ByVal sender As Object, ByVal result As WS_PuntoVenta.GetVta_MovimientosCajasCompletedEventArgs)
-        If result.Result IsNot Nothing AndAlso result.Result.Count > 0 Then
+        If result.Error Is Nothing AndAlso result.Result IsNot Nothing AndAlso result.Result.Count > 0 Then
             Me.dgSalidas.ItemsSource = result.Result
             Dim total As Double
             For i As Integer = 0 To result.Result.Count - 1

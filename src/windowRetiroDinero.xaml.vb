@@ -40,8 +40,9 @@ Partial Public Class windowRetiroDinero
 
     End Sub
     Public Sub VtaCortesCompleted(ByVal sender As Object, ByVal result As GetVtaCortesCompletedEventArgs)
-        ' With no rows returned, ImporteEnCaja stays at 0 and focus is not moved to the amount.
-        If result.Result.Count > 0 Then
+        ' With a failed call or no rows returned, ImporteEnCaja stays at 0 and focus is not moved to
+        ' the amount.
+        If result.Error Is Nothing AndAlso result.Result.Count > 0 Then
             With result.Result(0)
                 ' Cash on hand is the opening amount plus cash sales plus deposits minus
                 ' withdrawals, e.g. 500 + 1200 + 100 - 300 = 1500.
@@ -69,13 +70,7 @@ Partial Public Class windowRetiroDinero
     Private Sub txtDescripcion_KeyUp(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txtDescripcion.KeyUp
         Select Case e.Key
             Case Input.Key.Enter
-                ' Until the service replies, ImporteEnCaja is still 0, so the limit check compares
-                ' against zero.
-                If Not IsValid() OrElse txtImporte.Text <= ImporteEnCaja Then
-                    IngresarMovimiento()
-                Else
-                    MessageBox.Show("Supera el Monto Total en Caja que debe ser: " & ImporteEnCaja.ToString("C"))
-                End If
+                IngresarMovimiento()
             Case Input.Key.Up
                 txtImporte.Focus()
             Case Input.Key.Escape
@@ -86,7 +81,11 @@ Partial Public Class windowRetiroDinero
         IngresarMovimiento()
     End Sub
     Protected Sub IngresarMovimiento()
-        If IsValid() Then
+        ' Only a withdrawal is held to the cash in the drawer. Until the service replies,
+        ' ImporteEnCaja is still 0, so the limit check compares against zero.
+        If IsValid() AndAlso MovimientoCaja.TipoMovimiento = 0 AndAlso txtImporte.Text > ImporteEnCaja Then
+            MessageBox.Show("Supera el Monto Total en Caja que debe ser: " & ImporteEnCaja.ToString("C"))
+        ElseIf IsValid() Then
             MovimientoCaja.Importe = txtImporte.Text
             MovimientoCaja.Descripcion = txtDescripcion.Text
             Me.DialogResult = True
