@@ -39,7 +39,7 @@ Partial Public Class windowConsultaPrecios
         End If
     End Sub
     Public Sub ProductosServiciosCodigoCompletado(ByVal sender As System.Object, ByVal result As PV6.WS_PuntoVenta.GetProductosServiciosCompletedEventArgs)
-        If Not result.Result Is Nothing AndAlso result.Result.Count > 0 Then
+        If result.Error Is Nothing AndAlso Not result.Result Is Nothing AndAlso result.Result.Count > 0 Then
             Dim nvo As New ClsPV.ClsVentaDetalle
             With nvo
                 .CvePS = result.Result(0).CvePS
@@ -86,7 +86,7 @@ Partial Public Class windowConsultaPrecios
         End If
     End Sub
     Public Sub ProductosServiciosPSCompletado(ByVal sender As System.Object, ByVal result As PV6.WS_PuntoVenta.GetProductosServiciosCompletedEventArgs)
-        If result.Result.Count > 0 Then
+        If result.Error Is Nothing AndAlso Not result.Result Is Nothing AndAlso result.Result.Count > 0 Then
             dgProductosServicios.ItemsSource = result.Result
             ' The whole result is kept so Enter can look up the chosen row's code.
             ls = result
@@ -95,6 +95,7 @@ Partial Public Class windowConsultaPrecios
             dgProductosServicios.Focus()
 
             dgProductosServicios.SelectedIndex = 0
+            Index_ = 0
         Else
             lblMensaje.Text = "PRODUCTO NO ENCONTRADO"
             txtProductoServicio.Text = ""
@@ -108,9 +109,9 @@ Partial Public Class windowConsultaPrecios
     Private Sub dgProductosServicios_KeyUp(sender As System.Object, e As System.Windows.Input.KeyEventArgs) Handles dgProductosServicios.KeyUp
         Select Case e.Key
             Case Key.Enter
-                ' Index_ changes only when Up or Down is released, so Enter returns the code of
-                ' the row last reached with the arrow keys. The caller reads Codigo_ after
-                ' DialogResult True.
+                ' Enter moves the selection down before KeyUp, so Index_ holds the row picked:
+                ' set to 0 by a new list, then by Up, Down or a click. The caller reads Codigo_
+                ' after DialogResult True.
                 Codigo_ = ls.Result(Index_).Codigo
                 Me.DialogResult = True
             Case Key.Subtract
@@ -131,5 +132,9 @@ Partial Public Class windowConsultaPrecios
             Case Key.Up, Key.Down
                 Index_ = dgProductosServicios.SelectedIndex
         End Select
+    End Sub
+
+    Private Sub dgProductosServicios_MouseLeftButtonUp(sender As Object, e As System.Windows.Input.MouseButtonEventArgs) Handles dgProductosServicios.MouseLeftButtonUp
+        Index_ = dgProductosServicios.SelectedIndex
     End Sub
 End Class
