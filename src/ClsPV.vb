@@ -34,6 +34,8 @@ Public Class ClsPV
     Public Sub ProductosServicios(ByVal Codigo As String, ByVal PS As String)
         ' Callers poll Terminado; it stays False until the completion handler runs.
         Terminado_ = False
+        ' The proxy is shared by every lookup, so the handler is attached once.
+        RemoveHandler proxy.GetProductosServiciosCompleted, AddressOf ProductosServiciosCompletado
         AddHandler proxy.GetProductosServiciosCompleted, AddressOf ProductosServiciosCompletado
         ' Needs App.UsuarioActual set beforehand, since the company and branch keys are read from
         ' it.
@@ -42,9 +44,9 @@ Public Class ClsPV
     End Sub
 
     Protected Sub ProductosServiciosCompletado(ByVal sender As Object, ByVal result As WS_PuntoVenta.GetProductosServiciosCompletedEventArgs)
-        ' Articulo is filled only on exactly one match; zero or several matches leave its previous
-        ' values untouched.
-        If result.Result.Count = 1 Then
+        ' Articulo is filled only on exactly one match; a failed call, zero or several matches leave
+        ' its previous values untouched.
+        If result.Error Is Nothing AndAlso result.Result.Count = 1 Then
             With Articulo
                 .Cantidad = 1
                 .Codigo = result.Result.Item(0).Codigo

@@ -12,6 +12,7 @@ Partial Public Class InicioCorte
 	End Sub
 
 	Private Sub btnIniciarTurno_Click(sender As Object, e As RoutedEventArgs) Handles btnIniciarTurno.Click
+		If Not IsNumeric(txtImporteInicial.Text) Then Exit Sub
 		Dim _proxy As New WS_PuntoVenta.WS_PuntoVentaSoapClient
 		AddHandler _proxy.AddVtaCortesCompleted, AddressOf AddVtaCortesCompleted
 		_proxy.AddVtaCortesAsync(Now, CDec(txtImporteInicial.Text), App.UsuarioActual.CveUsuario, txtDescripcion.Text, App.UsuarioActual.CveEmpresa)

@@ -84,7 +84,7 @@ Partial Public Class MainPage
 		proxy.GetUsuariosDetalleAsync(App.UsuarioActual.CveUsuario)
 	End Sub
 	Public Sub GetUsuariosDetalleCompleted(ByVal sender As Object, ByVal result As WS_PuntoVenta.GetUsuariosDetalleCompletedEventArgs)
-		If result.Result.CveUsuario > 0 Then
+		If result.Error Is Nothing AndAlso result.Result IsNot Nothing AndAlso result.Result.CveUsuario > 0 Then
 			App.UsuarioActual = result.Result
 			proxy = New WS_PuntoVenta.WS_PuntoVentaSoapClient
 			AddHandler proxy.GetVtaCortesCompleted, AddressOf VtaCortesCompleted
@@ -95,7 +95,9 @@ Partial Public Class MainPage
 		End If
 	End Sub
 	Public Sub VtaCortesCompleted(ByVal sender As Object, ByVal result As WS_PuntoVenta.GetVtaCortesCompletedEventArgs)
-		If result.Result.Count > 0 Then
+		If result.Error IsNot Nothing Then
+			MessageBox.Show(result.Error.Message)
+		ElseIf result.Result.Count > 0 Then
 			With Corte
 				.CveCorte = result.Result(0).CveCorte
 				.Descripcion = result.Result(0).Descripcion
@@ -149,7 +151,7 @@ Partial Public Class MainPage
 	End Sub
 
 	Public Sub IniciarSesionCompleted(ByVal sender As Object, ByVal result As ws_SIG.Login2CompletedEventArgs)
-		If Not result.Result Is Nothing AndAlso result.Result.CveUsuario > "0" Then
+		If result.Error Is Nothing AndAlso Not result.Result Is Nothing AndAlso result.Result.CveUsuario > "0" Then
 			Dim _userWS As ws_SIG.UsuarioWs = result.Result
 			App.UsuarioActual = New WS_PuntoVenta.UsuarioWS
 			App.UsuarioActual.Empresa = New WS_PuntoVenta.Empresa

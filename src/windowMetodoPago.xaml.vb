@@ -67,6 +67,8 @@ Partial Public Class windowMetodoPago
     Private Sub txtImporte_KeyUp(sender As Object, e As KeyEventArgs) Handles txtImporte.KeyUp
         Select Case e.Key
             Case Key.Enter
+                ' An amount that is not a number stays in the box to be corrected.
+                If Not IsNumeric(txtImporte.Text) Then Exit Select
                 txtMetodoPagoSeleccionado.Text = String.Format("{0} : {1}", txtMetodoPagoSeleccionado.Text, txtImporte.Text)
                 ' This adds to the method's Importe, so paying twice with one key accumulates.
                 ls(ls.IndexOf((From item In ls Where item.CveMetodoPago = txtCveMetodoPago.Text).First)).Importe += CDbl(txtImporte.Text)
@@ -126,8 +128,8 @@ Partial Public Class windowMetodoPago
     End Function
 
     Public Sub MetodosPagosCompletado(sender As Object, result As WS_PuntoVenta.GetMetodosPagosCompletedEventArgs)
-        ' If the service returns no methods, ls stays empty and every key is reported invalid.
-        If result.Result.Count > 0 Then
+        ' If the call fails or returns no methods, ls stays empty and every key is reported invalid.
+        If result.Error Is Nothing AndAlso result.Result.Count > 0 Then
             dgMetodosPago.ItemsSource = result.Result
             ls = result.Result
         Else

@@ -49,7 +49,7 @@ Partial Public Class windowPermiso
 
     Public Sub UsuariosRolesProcesosCompletado(sender As Object, result As WS_PuntoVenta.GetUsuariosRolesProcesosCompletedEventArgs)
         'si es mayor a 0 quiere decir que el usuario tiene permiso para realizar esa actividad
-        If result.Result > 0 Then
+        If result.Error Is Nothing AndAlso result.Result > 0 Then
             Autorizado_ = True
             CveUsuario_ = result.Result
         Else
