@@ -466,7 +466,6 @@ Partial Public Class Principal : Inherits UserControl
             IVATicket = txtIVA.Text
             TotalTicket = txtTotal.Text
             itemIndex = 0
-            printDoc.Print("Ticket")
 
             Articulos.Clear()
 
@@ -478,6 +477,9 @@ Partial Public Class Principal : Inherits UserControl
             txtIVA.Text = "0"
             txtTotal.Text = "0"
             txtDescuento.Text = "0"
+            ' Printed last: outside a user action an untrusted application's Print throws, and the
+            ' saved sale must still leave the screen.
+            printDoc.Print("Ticket")
         End If
     End Sub
 
