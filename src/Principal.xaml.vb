@@ -336,7 +336,7 @@ Partial Public Class Principal : Inherits UserControl
             .TipoDocto = "Rem"
             .FolioFact = -1
             .CveCliente = 3530
-            ' The amounts come from the boxes that SumarToTales fills, so the totals must be
+            ' The amounts come from the boxes that SumarTotales fills, so the totals must be
             ' recalculated before payment is opened.
             .SubTotal = txtSubTotal.Text
             .Descuento = txtDescuento.Text
@@ -438,7 +438,7 @@ Partial Public Class Principal : Inherits UserControl
             ' changed in place on an existing line.
             dgArticulos.ItemsSource = ""
             dgArticulos.ItemsSource = Articulos
-            SumarToTales()
+            SumarTotales()
         Else
             lblProductoServicio.Text = "PRODUCTO NO ENCONTRADO"
         End If
@@ -508,12 +508,12 @@ Partial Public Class Principal : Inherits UserControl
 
         dgArticulos.ItemsSource = ""
         dgArticulos.ItemsSource = Articulos
-        SumarToTales()
+        SumarTotales()
 
         dgModificado()
     End Sub
 
-    Protected Sub SumarToTales()
+    Protected Sub SumarTotales()
 
 
         ' Decimal is used so the sums of many lines do not pick up binary rounding.

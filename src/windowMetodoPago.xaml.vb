@@ -83,7 +83,7 @@ Partial Public Class windowMetodoPago
 
                 txtImporte.Text = ""
 
-                If SumarToTales() = True Then
+                If SumarTotales() = True Then
                     MetodosPago = ls
                     Me.DialogResult = True
                 End If
@@ -101,7 +101,7 @@ Partial Public Class windowMetodoPago
     ''' Returns True once Pagado reaches Total; for example, Total 100 paid as 60 and 50 gives
     ''' Pagado 110 and Cambio 10.
     ''' </summary>
-    Protected Function SumarToTales() As Boolean
+    Protected Function SumarTotales() As Boolean
 
         'pagado
         Pagado = 0
