@@ -180,7 +180,7 @@ Partial Public Class Principal : Inherits UserControl
 
     Private Sub MetodosPago()
         Dim MetodoPago As New windowMetodoPago(txtTotal.Text)
-        AddHandler MetodoPago.Closed, AddressOf popup_Closed
+        AddHandler MetodoPago.Closed, AddressOf popupMetodoPago_Closed
         MetodoPago.Show()
     End Sub
 
@@ -265,7 +265,7 @@ Partial Public Class Principal : Inherits UserControl
         End Select
     End Sub
 
-    Private Sub popup_Closed(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub popupMetodoPago_Closed(ByVal sender As Object, ByVal e As EventArgs)
         Dim MetodoPago As windowMetodoPago = CType(sender, windowMetodoPago)
         If MetodoPago.DialogResult = True Then
             FinalizarVenta(MetodoPago.MetodosPago)
