@@ -28,9 +28,9 @@ Partial Public Class windowCerrarTurno
     End Sub
 
     Private Sub CargaDatosCorte()
-        Dim categories As New WS_PuntoVenta.WS_PuntoVentaSoapClient
-        AddHandler categories.GetVtaCortesCompleted, AddressOf GetVtaCortesCompleted
-        categories.GetVtaCortesAsync("-1", "-1", App.UsuarioActual.CveUsuario, App.UsuarioActual.CveEmpresa, 0)
+        Dim proxy As New WS_PuntoVenta.WS_PuntoVentaSoapClient
+        AddHandler proxy.GetVtaCortesCompleted, AddressOf GetVtaCortesCompleted
+        proxy.GetVtaCortesAsync("-1", "-1", App.UsuarioActual.CveUsuario, App.UsuarioActual.CveEmpresa, 0)
     End Sub
     Public Sub GetVtaCortesCompleted(ByVal sender As Object, ByVal result As WS_PuntoVenta.GetVtaCortesCompletedEventArgs)
         ' Only the first row returned is shown. On a failed call or a null or empty result the
@@ -55,9 +55,9 @@ Partial Public Class windowCerrarTurno
     End Sub
 
     Private Sub CargaVentasPago()
-        Dim categories As New WS_PuntoVenta.WS_PuntoVentaSoapClient
-        AddHandler categories.GetVentasPagoGetCompleted, AddressOf GetVentasPagoGetCompleted
-        categories.GetVentasPagoGetAsync(ModXML.Corte.CveCorte, App.UsuarioActual.CveEmpresa)
+        Dim proxy As New WS_PuntoVenta.WS_PuntoVentaSoapClient
+        AddHandler proxy.GetVentasPagoGetCompleted, AddressOf GetVentasPagoGetCompleted
+        proxy.GetVentasPagoGetAsync(ModXML.Corte.CveCorte, App.UsuarioActual.CveEmpresa)
     End Sub
     Public Sub GetVentasPagoGetCompleted(ByVal sender As Object, ByVal result As WS_PuntoVenta.GetVentasPagoGetCompletedEventArgs)
         ' On a failed call or a null or empty result the grid and its total stay blank rather than
@@ -73,10 +73,10 @@ Partial Public Class windowCerrarTurno
     End Sub
 
     Private Sub CargaEntradas()
-        Dim categories As New WS_PuntoVenta.WS_PuntoVentaSoapClient
-        AddHandler categories.GetVta_MovimientosCajasCompleted, AddressOf GetVta_MovimientosCajasCompletedEntradas
+        Dim proxy As New WS_PuntoVenta.WS_PuntoVentaSoapClient
+        AddHandler proxy.GetVta_MovimientosCajasCompleted, AddressOf GetVta_MovimientosCajasCompletedEntradas
         '- Tipo: Tipo de Movimiento (1 Entrada ó 0 Salida)
-        categories.GetVta_MovimientosCajasAsync(ModXML.Corte.CveCorte, 1)
+        proxy.GetVta_MovimientosCajasAsync(ModXML.Corte.CveCorte, 1)
     End Sub
     Public Sub GetVta_MovimientosCajasCompletedEntradas(ByVal sender As Object, ByVal result As WS_PuntoVenta.GetVta_MovimientosCajasCompletedEventArgs)
         If result.Error Is Nothing AndAlso result.Result IsNot Nothing AndAlso result.Result.Count > 0 Then
@@ -90,12 +90,12 @@ Partial Public Class windowCerrarTurno
     End Sub
 
     Private Sub CargaSalidas()
-        Dim categories As New WS_PuntoVenta.WS_PuntoVentaSoapClient
+        Dim proxy As New WS_PuntoVenta.WS_PuntoVentaSoapClient
         ' Entries and withdrawals each use a separate client. If they shared one, both handlers
         ' would fire for each response and show the wrong list.
-        AddHandler categories.GetVta_MovimientosCajasCompleted, AddressOf GetVta_MovimientosCajasCompletedSalidas
+        AddHandler proxy.GetVta_MovimientosCajasCompleted, AddressOf GetVta_MovimientosCajasCompletedSalidas
         '- Tipo: Tipo de Movimiento (1 Entrada ó 0 Salida)
-        categories.GetVta_MovimientosCajasAsync(ModXML.Corte.CveCorte, 0)
+        proxy.GetVta_MovimientosCajasAsync(ModXML.Corte.CveCorte, 0)
     End Sub
     Public Sub GetVta_MovimientosCajasCompletedSalidas(ByVal sender As Object, ByVal result As WS_PuntoVenta.GetVta_MovimientosCajasCompletedEventArgs)
         If result.Error Is Nothing AndAlso result.Result IsNot Nothing AndAlso result.Result.Count > 0 Then

@@ -84,9 +84,9 @@ Public Class PuntoVentaTests
     End Function
 
     Private Shared Async Function Movimientos(ByVal CveCorte As Integer, ByVal TipoMovimiento As Integer) As Task(Of ObjectModel.ObservableCollection(Of ClsMovimientosCajaWS))
-        Dim categories As New WS_PuntoVentaSoapClient
-        Return (Await Llamar(Of GetVta_MovimientosCajasCompletedEventArgs)(Sub(h) AddHandler categories.GetVta_MovimientosCajasCompleted, h,
-                                                                          Sub() categories.GetVta_MovimientosCajasAsync(CveCorte, TipoMovimiento))).Result
+        Dim proxy As New WS_PuntoVentaSoapClient
+        Return (Await Llamar(Of GetVta_MovimientosCajasCompletedEventArgs)(Sub(h) AddHandler proxy.GetVta_MovimientosCajasCompleted, h,
+                                                                          Sub() proxy.GetVta_MovimientosCajasAsync(CveCorte, TipoMovimiento))).Result
     End Function
 
     Private Shared Async Function Cerrar(ByVal CveCorte As Integer) As Task(Of Boolean)
