@@ -4,7 +4,7 @@ Partial Public Class windowConsultaPrecios
     Inherits ChildWindow
     Public Codigo_ As String = ""
     Dim Index_ As Integer
-    Dim ls As PV6.WS_PuntoVenta.GetProductosServiciosCompletedEventArgs
+    Dim Resultado As PV6.WS_PuntoVenta.GetProductosServiciosCompletedEventArgs
     Public Sub New()
         InitializeComponent()
     End Sub
@@ -89,7 +89,7 @@ Partial Public Class windowConsultaPrecios
         If result.Error Is Nothing AndAlso Not result.Result Is Nothing AndAlso result.Result.Count > 0 Then
             dgProductosServicios.ItemsSource = result.Result
             ' The whole result is kept so Enter can look up the chosen row's code.
-            ls = result
+            Resultado = result
             dgProductosServicios.Visibility = Windows.Visibility.Visible
             ProductoServicio.Visibility = Windows.Visibility.Collapsed
             dgProductosServicios.Focus()
@@ -112,7 +112,7 @@ Partial Public Class windowConsultaPrecios
                 ' Enter moves the selection down before KeyUp, so Index_ holds the row picked:
                 ' set to 0 by a new list, then by Up, Down or a click. The caller reads Codigo_
                 ' after DialogResult True.
-                Codigo_ = ls.Result(Index_).Codigo
+                Codigo_ = Resultado.Result(Index_).Codigo
                 Me.DialogResult = True
             Case Key.Subtract
             Case Key.Add
