@@ -26,8 +26,6 @@ Public Class ClsPV
     Private disposedValue As Boolean = False
 
     Public Sub New()
-
-        Dim service As Uri = New Uri("http://localhost:49268/WcfDataService.svc")
     End Sub
 
 

@@ -18,7 +18,7 @@ Partial Public Class InicioCorte
 		_proxy.AddVtaCortesAsync(Now, CDec(txtImporteInicial.Text), App.UsuarioActual.CveUsuario, txtDescripcion.Text, App.UsuarioActual.CveEmpresa)
 	End Sub
 	Public Sub AddVtaCortesCompleted(ByVal sender As Object, ByVal result As WS_PuntoVenta.AddVtaCortesCompletedEventArgs)
-		If result.Error Is Nothing AndAlso result.Result > "0" Then
+		If result.Error Is Nothing AndAlso result.Result > 0 Then
 			Corte.CveCorte = result.Result
 			frmPrincipal.Visibility = Visibility.Visible
 			frmPrincipal.Navigate(New Uri("/Principal.xaml", UriKind.Relative))

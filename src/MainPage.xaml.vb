@@ -44,18 +44,14 @@ Partial Public Class MainPage
 		Try
 			'obtener query string
 			Dim qryStr As IDictionary(Of String, String) = HtmlPage.Document.QueryString
-			Dim vKey As String
-			Dim vValue As String
 			For Each item As KeyValuePair(Of String, String) In qryStr
-				vKey = item.Key
-				vValue = item.Value
-				Select Case vKey
+				Select Case item.Key
 					Case "PV_CveUsuario"
-						App.UsuarioActual.CveUsuario = CInt(vValue)
+						App.UsuarioActual.CveUsuario = CInt(item.Value)
 					Case "PV_fe"
-						App.PV_fe = If(IsDate(vValue), CDate(vValue), Nothing)
+						App.PV_fe = If(IsDate(item.Value), CDate(item.Value), Nothing)
 					Case "PV_fi"
-						App.PV_fi = vValue
+						App.PV_fi = item.Value
 
 				End Select
 			Next
@@ -115,8 +111,7 @@ Partial Public Class MainPage
 		Dim vDataIn As Byte() = System.Text.Encoding.UTF8.GetBytes(vsValue)
 		Dim vDataOut As Byte() = vSha1.ComputeHash(vDataIn)
 		vSha1.Clear()
-		Dim v64 As String = Convert.ToBase64String(vDataOut)
-		Return v64
+		Return Convert.ToBase64String(vDataOut)
 	End Function
 	Public Function encriptarHEX(ByVal vsValue As String) As String
 		Dim vSha1 As SHA1Managed = New SHA1Managed()
@@ -125,7 +120,7 @@ Partial Public Class MainPage
 		vSha1.Clear()
 		Dim vHEX As String = ""
 		For _i As Integer = 0 To vDataOut.Length - 1
-			vHEX += Hex(vDataOut(_i)).ToString.PadLeft(2, "0"c)
+			vHEX += Hex(vDataOut(_i)).PadLeft(2, "0"c)
 		Next
 		Return vHEX
 	End Function
@@ -151,7 +146,7 @@ Partial Public Class MainPage
 	End Sub
 
 	Public Sub IniciarSesionCompleted(ByVal sender As Object, ByVal result As ws_SIG.Login2CompletedEventArgs)
-		If result.Error Is Nothing AndAlso Not result.Result Is Nothing AndAlso result.Result.CveUsuario > "0" Then
+		If result.Error Is Nothing AndAlso Not result.Result Is Nothing AndAlso result.Result.CveUsuario > 0 Then
 			Dim _userWS As ws_SIG.UsuarioWs = result.Result
 			App.UsuarioActual = New WS_PuntoVenta.UsuarioWS
 			App.UsuarioActual.Empresa = New WS_PuntoVenta.Empresa

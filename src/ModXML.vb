@@ -35,12 +35,10 @@ Module ModXML
 	End Function
 
 	Public Function ObjetoToXml(ByVal obj As Object, ByVal tipo As System.Type) As String
-		Dim xml As String
 		Dim xmlSer As New XmlSerializer(tipo)
 		Dim textWriter As New StringWriter()
 		xmlSer.Serialize(textWriter, obj)
-		xml = textWriter.ToString()
-		Return xml
+		Return textWriter.ToString()
 	End Function
 	Public Function XmlToObjeto(ByVal obj As Object, ByVal tipo As System.Type) As Object
 		Dim xmlSer As New XmlSerializer(tipo)

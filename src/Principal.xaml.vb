@@ -56,7 +56,7 @@ Partial Public Class Principal : Inherits UserControl
             Dim itemElement = CType(ticket.ProductosServicios.ItemTemplate.LoadContent(), FrameworkElement)
             itemElement.DataContext = items(itemIndex)
 
-            CType(itemElement, UIElement).Measure(New Size(e.PrintableArea.Width, Double.PositiveInfinity))
+            itemElement.Measure(New Size(e.PrintableArea.Width, Double.PositiveInfinity))
 
             Dim futureHeight As Double = itemElement.DesiredSize.Height + ticket.DesiredSize.Height
 
@@ -375,10 +375,7 @@ Partial Public Class Principal : Inherits UserControl
 
         ' Exactly one match counts as found. A failed call, zero matches and several matches fall
         ' through to "not found".
-        Dim Res As Integer =
-            If(result.Error Is Nothing AndAlso Not result.Result Is Nothing AndAlso result.Result.Count = 1, 1, 0)
-
-        If Res Then
+        If result.Error Is Nothing AndAlso Not result.Result Is Nothing AndAlso result.Result.Count = 1 Then
             Dim Detalle As New ClsVentaDetalleWS()
             With Detalle
                 .CvePs = result.Result(0).CvePS
