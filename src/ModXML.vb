@@ -27,11 +27,11 @@ Module ModXML
 		Public CveSucursal As Integer = -1
 	End Class
 
-	Public Function ValorXML(ByVal n As String, ByVal Campo As String, Optional ByVal Retorno As String = "") As String
-		n = "<?xml version='1.0' encoding='utf-8' standalone='yes'?>" & n
-		Dim elems = XDocument.Parse(n)
-		Dim list = (From item In elems.Descendants(Campo) Select item.Value).FirstOrDefault
-		Return If(list, Retorno)
+	Public Function ValorXML(ByVal xml As String, ByVal Campo As String, Optional ByVal Retorno As String = "") As String
+		xml = "<?xml version='1.0' encoding='utf-8' standalone='yes'?>" & xml
+		Dim documento = XDocument.Parse(xml)
+		Dim valor = (From item In documento.Descendants(Campo) Select item.Value).FirstOrDefault
+		Return If(valor, Retorno)
 	End Function
 
 	Public Function ObjetoToXml(ByVal obj As Object, ByVal tipo As System.Type) As String
@@ -40,9 +40,9 @@ Module ModXML
 		xmlSer.Serialize(textWriter, obj)
 		Return textWriter.ToString()
 	End Function
-	Public Function XmlToObjeto(ByVal obj As Object, ByVal tipo As System.Type) As Object
+	Public Function XmlToObjeto(ByVal xml As Object, ByVal tipo As System.Type) As Object
 		Dim xmlSer As New XmlSerializer(tipo)
-		Dim textReader As New StringReader(obj)
+		Dim textReader As New StringReader(xml)
 		Return xmlSer.Deserialize(textReader)
 	End Function
 
