@@ -10,6 +10,399 @@ Imports System.Windows
 
 Namespace WS_PuntoVenta
     
+    <System.ServiceModel.MessageContractAttribute(IsWrapped:=false),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+    Partial Public Class HelloWorldRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="HelloWorld", [Namespace]:="http://tempuri.org/", Order:=0)>  _
+        Public Body As HelloWorldRequestBody
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal Body As HelloWorldRequestBody)
+            MyBase.New
+            Me.Body = Body
+        End Sub
+    End Class
+    
+    <System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://tempuri.org/"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+    Partial Public Class HelloWorldRequestBody
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+    End Class
+    
+    <System.ServiceModel.MessageContractAttribute(IsWrapped:=false),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+    Partial Public Class HelloWorldResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="HelloWorldResponse", [Namespace]:="http://tempuri.org/", Order:=0)>  _
+        Public Body As HelloWorldResponseBody
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal Body As HelloWorldResponseBody)
+            MyBase.New
+            Me.Body = Body
+        End Sub
+    End Class
+    
+    <System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://tempuri.org/"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+    Partial Public Class HelloWorldResponseBody
+        
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+        Public HelloWorldResult As String
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal HelloWorldResult As String)
+            MyBase.New
+            Me.HelloWorldResult = HelloWorldResult
+        End Sub
+    End Class
+    
+    <System.ServiceModel.MessageContractAttribute(IsWrapped:=false),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+    Partial Public Class GetProductosServiciosRequest
+        
+        ''' <summary>
+        ''' With IsWrapped false there is no extra wrapper element. This member alone forms the
+        ''' body, and its Name and Namespace give the element the service matches to the
+        ''' GetProductosServicios operation.
+        ''' </summary>
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="GetProductosServicios", [Namespace]:="http://tempuri.org/", Order:=0)>  _
+        Public Body As GetProductosServiciosRequestBody
+        
+        ''' <summary>
+        ''' The parameterless constructor leaves Body as Nothing, so Body must be set before the
+        ''' request is sent.
+        ''' </summary>
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal Body As GetProductosServiciosRequestBody)
+            MyBase.New
+            Me.Body = Body
+        End Sub
+    End Class
+    
+    <System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://tempuri.org/"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+    Partial Public Class GetProductosServiciosRequestBody
+        
+        ''' <summary>
+        ''' The integer members keep the default of emitting their value, so 0 is still written and
+        ''' the service receives 0 rather than a missing element. Order fixes the sequence: CvePS,
+        ''' CveClasificacion, Codigo, PS, CveEmpresa, CveSucursal.
+        ''' </summary>
+        <System.Runtime.Serialization.DataMemberAttribute(Order:=0)>  _
+        Public CvePS As Integer
+        
+        <System.Runtime.Serialization.DataMemberAttribute(Order:=1)>  _
+        Public CveClasificacion As Integer
+        
+        ''' <summary>
+        ''' Codigo and PS are dropped from the message when Nothing. An empty string is still sent.
+        ''' </summary>
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=2)>  _
+        Public Codigo As String
+        
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=3)>  _
+        Public PS As String
+        
+        <System.Runtime.Serialization.DataMemberAttribute(Order:=4)>  _
+        Public CveEmpresa As Integer
+        
+        <System.Runtime.Serialization.DataMemberAttribute(Order:=5)>  _
+        Public CveSucursal As Integer
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        ''' <summary>
+        ''' Arguments go straight into the fields without checks. Passing Nothing for Codigo or PS
+        ''' simply omits those elements.
+        ''' </summary>
+        Public Sub New(ByVal CvePS As Integer, ByVal CveClasificacion As Integer, ByVal Codigo As String, ByVal PS As String, ByVal CveEmpresa As Integer, ByVal CveSucursal As Integer)
+            MyBase.New
+            Me.CvePS = CvePS
+            Me.CveClasificacion = CveClasificacion
+            Me.Codigo = Codigo
+            Me.PS = PS
+            Me.CveEmpresa = CveEmpresa
+            Me.CveSucursal = CveSucursal
+        End Sub
+    End Class
+    
+    <System.ServiceModel.MessageContractAttribute(IsWrapped:=false),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+    Partial Public Class GetProductosServiciosResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="GetProductosServiciosResponse", [Namespace]:="http://tempuri.org/", Order:=0)>  _
+        Public Body As GetProductosServiciosResponseBody
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal Body As GetProductosServiciosResponseBody)
+            MyBase.New
+            Me.Body = Body
+        End Sub
+    End Class
+    
+    <System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://tempuri.org/"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+    Partial Public Class GetProductosServiciosResponseBody
+        
+        ''' <summary>
+        ''' Left out when Nothing, so a reply without this element gives Nothing rather than an
+        ''' empty collection. Callers must test for Nothing before enumerating.
+        ''' </summary>
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+        Public GetProductosServiciosResult As System.Collections.ObjectModel.ObservableCollection(Of ClsProductosServiciosWS)
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal GetProductosServiciosResult As System.Collections.ObjectModel.ObservableCollection(Of ClsProductosServiciosWS))
+            MyBase.New
+            Me.GetProductosServiciosResult = GetProductosServiciosResult
+        End Sub
+    End Class
+    
+    <System.ServiceModel.MessageContractAttribute(IsWrapped:=false),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+    Partial Public Class GetUsuariosDetalleRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="GetUsuariosDetalle", [Namespace]:="http://tempuri.org/", Order:=0)>  _
+        Public Body As GetUsuariosDetalleRequestBody
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal Body As GetUsuariosDetalleRequestBody)
+            MyBase.New
+            Me.Body = Body
+        End Sub
+    End Class
+    
+    <System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://tempuri.org/"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+    Partial Public Class GetUsuariosDetalleRequestBody
+        
+        ''' <summary>
+        ''' A CveUsuario of 0 is still sent, because the default value is emitted.
+        ''' </summary>
+        <System.Runtime.Serialization.DataMemberAttribute(Order:=0)>  _
+        Public CveUsuario As Integer
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal CveUsuario As Integer)
+            MyBase.New
+            Me.CveUsuario = CveUsuario
+        End Sub
+    End Class
+    
+    <System.ServiceModel.MessageContractAttribute(IsWrapped:=false),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+    Partial Public Class GetUsuariosDetalleResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="GetUsuariosDetalleResponse", [Namespace]:="http://tempuri.org/", Order:=0)>  _
+        Public Body As GetUsuariosDetalleResponseBody
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal Body As GetUsuariosDetalleResponseBody)
+            MyBase.New
+            Me.Body = Body
+        End Sub
+    End Class
+    
+    <System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://tempuri.org/"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+    Partial Public Class GetUsuariosDetalleResponseBody
+        
+        ''' <summary>
+        ''' Nothing when the reply carries no user element, so check before reading its members.
+        ''' </summary>
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+        Public GetUsuariosDetalleResult As UsuarioWS
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal GetUsuariosDetalleResult As UsuarioWS)
+            MyBase.New
+            Me.GetUsuariosDetalleResult = GetUsuariosDetalleResult
+        End Sub
+    End Class
+    
+    <System.ServiceModel.MessageContractAttribute(IsWrapped:=false),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+    Partial Public Class GetUsuariosRolesProcesosRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="GetUsuariosRolesProcesos", [Namespace]:="http://tempuri.org/", Order:=0)>  _
+        Public Body As GetUsuariosRolesProcesosRequestBody
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal Body As GetUsuariosRolesProcesosRequestBody)
+            MyBase.New
+            Me.Body = Body
+        End Sub
+    End Class
+    
+    <System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://tempuri.org/"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+    Partial Public Class GetUsuariosRolesProcesosRequestBody
+        
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+        Public Usuario As String
+        
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=1)>  _
+        Public Contraseña As String
+        
+        <System.Runtime.Serialization.DataMemberAttribute(Order:=2)>  _
+        Public CveProceso As Integer
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal Usuario As String, ByVal Contraseña As String, ByVal CveProceso As Integer)
+            MyBase.New
+            Me.Usuario = Usuario
+            Me.Contraseña = Contraseña
+            Me.CveProceso = CveProceso
+        End Sub
+    End Class
+    
+    <System.ServiceModel.MessageContractAttribute(IsWrapped:=false),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+    Partial Public Class GetUsuariosRolesProcesosResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="GetUsuariosRolesProcesosResponse", [Namespace]:="http://tempuri.org/", Order:=0)>  _
+        Public Body As GetUsuariosRolesProcesosResponseBody
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal Body As GetUsuariosRolesProcesosResponseBody)
+            MyBase.New
+            Me.Body = Body
+        End Sub
+    End Class
+    
+    <System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://tempuri.org/"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+    Partial Public Class GetUsuariosRolesProcesosResponseBody
+        
+        ''' <summary>
+        ''' Not required, so if the element is absent the result stays 0. That cannot be told apart
+        ''' from a real 0 returned by the service.
+        ''' </summary>
+        <System.Runtime.Serialization.DataMemberAttribute(Order:=0)>  _
+        Public GetUsuariosRolesProcesosResult As Integer
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal GetUsuariosRolesProcesosResult As Integer)
+            MyBase.New
+            Me.GetUsuariosRolesProcesosResult = GetUsuariosRolesProcesosResult
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+    Partial Public Class GetMetodosPagosRequest
+        
+        ''' <summary>
+        ''' Same unwrapped layout as the other requests. The body element is named GetMetodosPagos
+        ''' in the tempuri.org namespace.
+        ''' </summary>
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="GetMetodosPagos", [Namespace]:="http://tempuri.org/", Order:=0)>  _
+        Public Body As GetMetodosPagosRequestBody
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal Body As GetMetodosPagosRequestBody)
+            MyBase.New
+            Me.Body = Body
+        End Sub
+    End Class
+    
+    <System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://tempuri.org/"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+    Partial Public Class GetMetodosPagosRequestBody
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+    End Class
+    
     ''' <summary>
     ''' Response envelope for GetMetodosPagos. IsWrapped is false, so no extra wrapper element is
     ''' added around the body. The body member below is the only element the service reply is
