@@ -190,8 +190,8 @@ Partial Public Class Principal : Inherits UserControl
         Consulta.Show()
     End Sub
 
-    Private Sub Permiso(ByVal CveProceso As Integer, Optional Key As Integer = -1)
-        Dim VentanaPermiso As New windowPermiso(CveProceso, Key)
+    Private Sub Permiso(ByVal CveProceso As Integer, Optional TipoMovimiento As Integer = -1)
+        Dim VentanaPermiso As New windowPermiso(CveProceso, TipoMovimiento)
         AddHandler VentanaPermiso.Closed, AddressOf popupPermiso_Closed
         VentanaPermiso.Show()
     End Sub
@@ -213,9 +213,9 @@ Partial Public Class Principal : Inherits UserControl
                     dgModificando()
                 Case 65
 
-                    ' F10 and F11 both open the withdrawal window. They differ only in the key
-                    ' value passed through the permission window.
-                    Dim Retiro As New windowRetiroDinero(Permiso.CveUsuario_, Permiso.Key_)
+                    ' F10 and F11 both open the withdrawal window. They differ only in the movement
+                    ' type passed through the permission window.
+                    Dim Retiro As New windowRetiroDinero(Permiso.CveUsuario_, Permiso.TipoMovimiento_)
                     AddHandler Retiro.Closed, AddressOf popupRetiroDinero_Closed
                     Retiro.Show()
                 Case 66

@@ -8,17 +8,17 @@ Partial Public Class windowPermiso
     Inherits ChildWindow
 
     Public CveProceso_ As Integer
-    Public Key_ As Integer
+    Public TipoMovimiento_ As Integer
     Public CveUsuario_ As Integer
     ''' <summary>
     ''' Stays False until the service answers with a positive value; CveUsuario_ is set only then.
     ''' </summary>
     Public Autorizado_ As Boolean = False
 
-    Sub New(ByVal CveProceso As Integer, Optional ByVal Key As Integer = -1)
+    Sub New(ByVal CveProceso As Integer, Optional ByVal TipoMovimiento As Integer = -1)
 
         CveProceso_ = CveProceso
-        Key_ = Key
+        TipoMovimiento_ = TipoMovimiento
 
         ' This call is required by the designer.
         InitializeComponent()
