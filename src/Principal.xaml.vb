@@ -378,7 +378,7 @@ Partial Public Class Principal : Inherits UserControl
         If result.Error Is Nothing AndAlso Not result.Result Is Nothing AndAlso result.Result.Count = 1 Then
             Dim Detalle As New ClsVentaDetalleWS()
             With Detalle
-                .CvePs = result.Result(0).CvePS
+                .CvePS = result.Result(0).CvePS
                 .CveUnidadMedida = result.Result(0).CveUnidadMedida
                 .Cantidad = 1
                 .Codigo = result.Result(0).Codigo
