@@ -44,14 +44,18 @@ Partial Public Class MainPage
 		Try
 			'obtener query string
 			Dim qryStr As IDictionary(Of String, String) = HtmlPage.Document.QueryString
+			Dim vKey As String
+			Dim vValue As String
 			For Each item As KeyValuePair(Of String, String) In qryStr
-				Select Case item.Key
+				vKey = item.Key
+				vValue = item.Value
+				Select Case vKey
 					Case "PV_CveUsuario"
-						App.UsuarioActual.CveUsuario = CInt(item.Value)
+						App.UsuarioActual.CveUsuario = CInt(vValue)
 					Case "PV_fe"
-						App.PV_fe = If(IsDate(item.Value), CDate(item.Value), Nothing)
+						App.PV_fe = If(IsDate(vValue), CDate(vValue), Nothing)
 					Case "PV_fi"
-						App.PV_fi = item.Value
+						App.PV_fi = vValue
 
 				End Select
 			Next
@@ -120,7 +124,7 @@ Partial Public Class MainPage
 		vSha1.Clear()
 		Dim vHEX As String = ""
 		For _i As Integer = 0 To vDataOut.Length - 1
-			vHEX += Hex(vDataOut(_i)).PadLeft(2, "0"c)
+			vHEX += Hex(vDataOut(_i)).ToString.PadLeft(2, "0"c)
 		Next
 		Return vHEX
 	End Function
